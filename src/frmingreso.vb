@@ -183,6 +183,7 @@ Public Class frmingreso
     End Sub
 
     Private Sub btnnuevo_Click(sender As Object, e As EventArgs) Handles btnnuevo.Click
+        cbocurso.SelectedIndex = -1
         cbocurso.Text = "Seleccionar curso:"
         ' The boxes are cleared before being disabled. Each Clear() lands in the empty-text
         ' branch, so no error is shown.
@@ -202,6 +203,7 @@ Public Class frmingreso
     ''' Same reset as Nuevo, plus the counter and all six lists.
     ''' </summary>
     Private Sub btnreiniciar_Click(sender As Object, e As EventArgs) Handles btnreiniciar.Click
+        cbocurso.SelectedIndex = -1
         cbocurso.Text = "Seleccionar curso:"
         txtn1.Clear()
         txtn2.Clear()
