@@ -126,6 +126,7 @@ Public Class frmingreso
             txtn1.Clear()
             txtn1.Select()
         End If
+        btnagregar.Enabled = txtn1.Text <> "" And txtn2.Text <> "" And txtn3.Text <> "" And txtn4.Text <> ""
     End Sub
 
     Private Sub txtn2_TextChanged(sender As Object, e As EventArgs) Handles txtn2.TextChanged
@@ -138,6 +139,7 @@ Public Class frmingreso
             txtn2.Clear()
             txtn2.Select()
         End If
+        btnagregar.Enabled = txtn1.Text <> "" And txtn2.Text <> "" And txtn3.Text <> "" And txtn4.Text <> ""
     End Sub
 
     Private Sub txtn3_TextChanged(sender As Object, e As EventArgs) Handles txtn3.TextChanged
@@ -150,20 +152,19 @@ Public Class frmingreso
             txtn3.Clear()
             txtn3.Select()
         End If
+        btnagregar.Enabled = txtn1.Text <> "" And txtn2.Text <> "" And txtn3.Text <> "" And txtn4.Text <> ""
     End Sub
 
     Private Sub txtn4_TextChanged(sender As Object, e As EventArgs) Handles txtn4.TextChanged
         If txtn4.Text = "" Then
         ElseIf UCase(txtn4.Text) = "A" Or UCase(txtn4.Text) = "B" Or UCase(txtn4.Text) = "C" Then
             txtn4.Text = UCase(txtn4.Text)
-            ' The last grade alone enables Agregar. Entering it first can add a row while earlier
-            ' boxes are still empty.
-            btnagregar.Enabled = True
         Else
             MsgBox("La evaluación es de A, B o C", MsgBoxStyle.Critical, "Error")
             txtn4.Clear()
             txtn4.Select()
         End If
+        btnagregar.Enabled = txtn1.Text <> "" And txtn2.Text <> "" And txtn3.Text <> "" And txtn4.Text <> ""
     End Sub
 
     ''' <summary>

@@ -90,7 +90,7 @@ Public Class FrmingresoTests
     End Sub
 
     <Fact>
-    Public Sub GradesAreShownUpperCaseAndMoveOnUntilNota4EnablesAgregar()
+    Public Sub GradesAreShownUpperCaseAndMoveOnUntilAllFourEnableAgregar()
         Course(0)
         Grades("a")
         Assert.Equal("A", Ctl("txtn1").Text)
@@ -100,6 +100,10 @@ Public Class FrmingresoTests
         Assert.False(Ctl("btnagregar").Enabled)
         Grades("a", "b", "c", "c")
         Assert.Equal({"A", "B", "C", "C"}, Boxes().Select(Function(box) box.Text))
+        Assert.True(Ctl("btnagregar").Enabled)
+        Grades("", "", "", "c")
+        Assert.False(Ctl("btnagregar").Enabled)
+        Grades("a", "b", "c")
         Assert.True(Ctl("btnagregar").Enabled)
         Assert.Empty(messages)
     End Sub
